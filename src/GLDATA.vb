@@ -134,10 +134,10 @@ Public Class GLDATA
                     End If
 
                 Next
-                ' Both indexes were taken before either insert. Inserting the 2000 row shifts
-                ' every later row down by one.
-                DataTable1.Rows.InsertAt(totalRow2000, indexRow2000 + 1)
+                ' Both indexes were taken before either insert, so the later 2001 subtotal goes in
+                ' first and inserting the 2000 row cannot shift it off its department.
                 DataTable1.Rows.InsertAt(totalRow2001, indexRow2001 + 1)
+                DataTable1.Rows.InsertAt(totalRow2000, indexRow2000 + 1)
 
 
             Catch ex As Exception
@@ -235,8 +235,8 @@ Public Class GLDATA
                     End If
 
                 Next
-                DataTable1.Rows.InsertAt(totalRow2000, indexRow2000 + 1)
                 DataTable1.Rows.InsertAt(totalRow2001, indexRow2001 + 1)
+                DataTable1.Rows.InsertAt(totalRow2000, indexRow2000 + 1)
 
 
             Catch ex As Exception
@@ -333,8 +333,8 @@ Public Class GLDATA
                     End If
 
                 Next
-                DataTable1.Rows.InsertAt(totalRow2000, indexRow2000 + 1)
                 DataTable1.Rows.InsertAt(totalRow2001, indexRow2001 + 1)
+                DataTable1.Rows.InsertAt(totalRow2000, indexRow2000 + 1)
 
 
             Catch ex As Exception
@@ -516,8 +516,8 @@ Public Class GLDATA
                     End If
 
                 Next
-                DataTable1.Rows.InsertAt(totalRow2000, indexRow2000 + 1)
                 DataTable1.Rows.InsertAt(totalRow2001, indexRow2001 + 1)
+                DataTable1.Rows.InsertAt(totalRow2000, indexRow2000 + 1)
 
 
             Catch ex As Exception

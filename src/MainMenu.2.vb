@@ -265,6 +265,12 @@ Partial Public Class MainMenu
         W.Show()
     End Sub
 
+    Private Sub NavPRD10_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRD10.LinkClicked
+        Dim W As New PRD10
+        NavPRD10.Enabled = False
+        W.Show()
+    End Sub
+
     Private Sub NavPER60_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPER60.LinkClicked
         Dim W As New PER60
         NavPER60.Enabled = False

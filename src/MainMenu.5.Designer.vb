@@ -25,6 +25,7 @@ Partial Class MainMenu
     Friend WithEvents NavPRR62 As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents NavPRR63 As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents NavPRR64 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPRD10 As DevExpress.XtraNavBar.NavBarItem
     Friend WithEvents NavBarControl16 As DevExpress.XtraNavBar.NavBarControl
     Friend WithEvents NavBarGroup17 As DevExpress.XtraNavBar.NavBarGroup
     Friend WithEvents NavPED_LOCK As DevExpress.XtraNavBar.NavBarItem

@@ -130,6 +130,7 @@ Partial Class MainMenu
         Me.NavPRR62 = New DevExpress.XtraNavBar.NavBarItem()
         Me.NavPRR63 = New DevExpress.XtraNavBar.NavBarItem()
         Me.NavPRR64 = New DevExpress.XtraNavBar.NavBarItem()
+        Me.NavPRD10 = New DevExpress.XtraNavBar.NavBarItem()
         Me.NavBarControl14 = New DevExpress.XtraNavBar.NavBarControl()
         Me.NavBarGroup15 = New DevExpress.XtraNavBar.NavBarGroup()
         Me.NavPRR60 = New DevExpress.XtraNavBar.NavBarItem()
@@ -1090,7 +1091,7 @@ Partial Class MainMenu
         Me.NavBarControl15.Appearance.NavigationPaneHeader.Options.UseFont = True
         Me.NavBarControl15.DragDropFlags = CType(0, DevExpress.XtraNavBar.NavBarDragDrop)
         Me.NavBarControl15.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.NavBarGroup16})
-        Me.NavBarControl15.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.NavPRR62, Me.NavPRR63, Me.NavPRR64})
+        Me.NavBarControl15.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.NavPRR62, Me.NavPRR63, Me.NavPRR64, Me.NavPRD10})
         Me.NavBarControl15.Location = New System.Drawing.Point(427, 351)
         Me.NavBarControl15.Name = "NavBarControl15"
         Me.NavBarControl15.Size = New System.Drawing.Size(400, 99)
@@ -1101,7 +1102,7 @@ Partial Class MainMenu
         '
         Me.NavBarGroup16.Caption = "Score and Level"
         Me.NavBarGroup16.Expanded = True
-        Me.NavBarGroup16.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.NavPRR62), New DevExpress.XtraNavBar.NavBarItemLink(Me.NavPRR63), New DevExpress.XtraNavBar.NavBarItemLink(Me.NavPRR64)})
+        Me.NavBarGroup16.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.NavPRR62), New DevExpress.XtraNavBar.NavBarItemLink(Me.NavPRR63), New DevExpress.XtraNavBar.NavBarItemLink(Me.NavPRR64), New DevExpress.XtraNavBar.NavBarItemLink(Me.NavPRD10)})
         Me.NavBarGroup16.Name = "NavBarGroup16"
         '
         'NavPRR62
@@ -1118,6 +1119,11 @@ Partial Class MainMenu
         '
         Me.NavPRR64.Caption = "[PRR64] SCORE HISTORY REPORT"
         Me.NavPRR64.Name = "NavPRR64"
+        '
+        'NavPRD10
+        '
+        Me.NavPRD10.Caption = "[PRD10] SCORE AND LEVEL SETUP"
+        Me.NavPRD10.Name = "NavPRD10"
         '
         'NavBarControl14
         '

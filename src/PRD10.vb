@@ -62,7 +62,7 @@ Public Class PRD10
 #End Region
 
     Private Sub PRD10_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-
+        MainMenu.NavPRD10.Enabled = True
     End Sub
 
     ''' <summary>

@@ -1,0 +1,16 @@
+''' <summary>
+''' LEK03 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class LEK03
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "LEK03"
+    End Sub
+
+    Private Sub LEK03_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavLEK03.Enabled = True
+    End Sub
+
+End Class

@@ -1,0 +1,16 @@
+''' <summary>
+''' PED01 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PED01
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PED01"
+    End Sub
+
+    Private Sub PED01_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPED01.Enabled = True
+    End Sub
+
+End Class

@@ -1,0 +1,16 @@
+''' <summary>
+''' PEP01 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PEP01
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PEP01"
+    End Sub
+
+    Private Sub PEP01_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPEP01.Enabled = True
+    End Sub
+
+End Class

@@ -1,0 +1,16 @@
+''' <summary>
+''' PER60 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PER60
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PER60"
+    End Sub
+
+    Private Sub PER60_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPER60.Enabled = True
+    End Sub
+
+End Class

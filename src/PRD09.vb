@@ -1,0 +1,16 @@
+''' <summary>
+''' PRD09 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PRD09
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PRD09"
+    End Sub
+
+    Private Sub PRD09_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPRD09.Enabled = True
+    End Sub
+
+End Class

@@ -1,0 +1,16 @@
+''' <summary>
+''' PRP03D window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PRP03D
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PRP03D"
+    End Sub
+
+    Private Sub PRP03D_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPRP03D.Enabled = True
+    End Sub
+
+End Class

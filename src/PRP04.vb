@@ -1,0 +1,16 @@
+''' <summary>
+''' PRP04 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PRP04
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PRP04"
+    End Sub
+
+    Private Sub PRP04_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPRP04.Enabled = True
+    End Sub
+
+End Class

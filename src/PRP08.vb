@@ -1,0 +1,16 @@
+''' <summary>
+''' PRP08 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PRP08
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PRP08"
+    End Sub
+
+    Private Sub PRP08_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPRP08.Enabled = True
+    End Sub
+
+End Class

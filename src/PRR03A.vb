@@ -1,0 +1,16 @@
+''' <summary>
+''' PRR03A window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PRR03A
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PRR03A"
+    End Sub
+
+    Private Sub PRR03A_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPRR03A.Enabled = True
+    End Sub
+
+End Class

@@ -1,0 +1,16 @@
+''' <summary>
+''' PRR11C window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PRR11C
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PRR11C"
+    End Sub
+
+    Private Sub PRR11C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPRR11C.Enabled = True
+    End Sub
+
+End Class

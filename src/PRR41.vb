@@ -1,0 +1,16 @@
+''' <summary>
+''' PRR41 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class PRR41
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "PRR41"
+    End Sub
+
+    Private Sub PRR41_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavPRR41.Enabled = True
+    End Sub
+
+End Class

@@ -1,0 +1,38 @@
+''' <summary>
+''' Wrapper over the embedded PRR74 layout, opened by the menu's NavPRR74 link in a
+''' ReportViewerForm. Its layout names no sections or parameters, so this class gives none.
+''' </summary>
+Public Class PRR74_Report
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "PRR74_Report.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Must equal the embedded resource name, namespace included, or the layout cannot be loaded.
+    ''' </summary>
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "NorriFen.PRR74_Report.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+End Class

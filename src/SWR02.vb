@@ -1,0 +1,16 @@
+''' <summary>
+''' SWR02 window, opened from the main menu. Its content is not part of this program; it holds only
+''' its title and gives its menu link back when it closes.
+''' </summary>
+Public Class SWR02
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "SWR02"
+    End Sub
+
+    Private Sub SWR02_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        MainMenu.NavSWR02.Enabled = True
+    End Sub
+
+End Class
