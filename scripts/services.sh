@@ -80,7 +80,7 @@ norrifen_services() {
         || { cat "$run/sqlserver-build.log" >&2; return 1; }
     nohup dotnet "$root/stubs/SqlServer/bin/Release/net10.0/SqlServer.dll" \
         --port "$sqlport" --user norrifen --password norrifen --database NORRIFEN \
-        --postgres "Host=127.0.0.1;Port=$pgport;Database=norrifen;Username=postgres" \
+        --postgres "Host=127.0.0.1;Port=$pgport;Database=norrifen;Username=postgres;Pooling=false" \
         >"$run/sqlserver.log" 2>&1 </dev/null &
     echo $! >"$run/sqlserver.pid"
     local i

@@ -12,7 +12,7 @@ Public Class GldataTests
                         "VALUES (@p0, '2024-03-25', '7', @p1, @p2, 1, 2, @p3, 3, 4, 5)", r(0), r(1), "G" & r(1), r(2))
         Next
         form = New NorriFen.GLDATA
-        form.Show()
+        RunAnswering(Sub() form.Show())
         form.TbxPayDate.Text = "25/03/2567"
         form.TbxBranch.Text = "7"
     End Sub

@@ -9,7 +9,7 @@ Public Class Prd10Tests
         TestDb.Exec("DELETE FROM [cs_score_range] WHERE [level] LIKE 'T%'")
         TestDb.Exec("INSERT INTO [cs_score_range] ([level],[min_score],[max_score]) VALUES ('T_OLD', 1, 2), ('T_DEL', 3, 4)")
         form = New NorriFen.PRD10
-        form.Show()
+        RunAnswering(Sub() form.Show())
         Pump()
     End Sub
 
