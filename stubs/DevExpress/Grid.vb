@@ -333,7 +333,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) If(c.VisibleIndex < 0, Integer.MaxValue, c.VisibleIndex)).ToList()
         End Function
 
-        ''' <summary>Applies the options and appearance to the DataGridView.</summary>
+        ''' <summary>Applies the options and appearance to the DataGridView, with rows tall enough for Thai (a taller fallback font).</summary>
         Friend Sub Sync()
             If GridControl Is Nothing Then Return
             Dim g = GridControl.Grid
@@ -341,6 +341,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             g.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             g.PerformLayout()
             g.DefaultCellStyle.Font = Appearance.Row.FontOr(g.Font)
+            g.RowTemplate.Height = Math.Max(g.RowTemplate.Height, TextRenderer.MeasureText("Ag" & ChrW(&HE01), g.DefaultCellStyle.Font).Height + 6)
             g.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.FontOr(g.Font)
         End Sub
 
