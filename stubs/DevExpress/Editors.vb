@@ -103,15 +103,6 @@ Namespace DevExpress.XtraEditors
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
-        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
-            If e.KeyData = Keys.Enter AndAlso EnterMoveNextControl Then
-                e.Handled = True
-                e.SuppressKeyPress = True
-                MoveNext()
-            End If
-            MyBase.OnKeyDown(e)
-        End Sub
-
         Private Sub MoveNext()
             Dim top As Control = If(CType(FindForm(), Control), Parent)
             If top IsNot Nothing Then top.SelectNextControl(Me, True, True, True, True)

@@ -121,7 +121,7 @@ Namespace DevExpress.XtraGrid
             Grid.Columns.Clear()
             For Each c In v.ShownColumns()
                 Dim dc As New DataGridViewTextBoxColumn With {.DataPropertyName = c.FieldName, .Name = c.FieldName,
-                    .HeaderText = If(String.IsNullOrEmpty(c.Caption), c.FieldName, c.Caption)}
+                    .HeaderText = c.HeaderText()}
                 If c.Width > 0 Then dc.Width = c.Width
                 If c.DisplayFormat.FormatType <> FormatType.None Then dc.DefaultCellStyle.Format = c.DisplayFormat.FormatString
                 dc.DefaultCellStyle.Alignment = c.AppearanceCell.Alignment()
@@ -212,6 +212,11 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property AppearanceCell As New AppearanceObject
         Public ReadOnly Property AppearanceHeader As New AppearanceObject
         Public ReadOnly Property SummaryItem As New GridColumnSummaryItem
+
+        ''' <summary>The column's header on screen and in exports: its caption, else its field name.</summary>
+        Friend Function HeaderText() As String
+            Return If(String.IsNullOrEmpty(Caption), FieldName, Caption)
+        End Function
     End Class
 End Namespace
 
@@ -357,7 +362,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim styles As New Dictionary(Of String, NPOI.SS.UserModel.ICellStyle)
             Dim head = sheet.CreateRow(0)
             For i = 0 To cols.Count - 1
-                head.CreateCell(i).SetCellValue(If(String.IsNullOrEmpty(cols(i).Caption), cols(i).FieldName, cols(i).Caption))
+                head.CreateCell(i).SetCellValue(cols(i).HeaderText())
             Next
             Dim n = 1
             If GridControl IsNot Nothing Then

@@ -219,10 +219,10 @@ Public Class TdsSession
     ' a broken connection.
     Private Function Command(sql As String, values As IEnumerable(Of Object)) As NpgsqlCommand
         If pg.State <> Data.ConnectionState.Open Then pg.Close() : pg.Open()
-        Dim shown = values.Select(Function(v) If(v Is Nothing, "NULL", Left(TsqlToPostgres.Parameter(v).Value.ToString(), 50)))
-        Console.WriteLine($"session {sessionId}: {sql.ReplaceLineEndings(" ")} -- {String.Join(", ", shown)}")
         Dim cmd As New NpgsqlCommand(sql, pg)
         For Each v In values : cmd.Parameters.Add(TsqlToPostgres.Parameter(v)) : Next
+        Dim shown = cmd.Parameters.Select(Function(p) If(IsDBNull(p.Value), "NULL", Left(p.Value.ToString(), 50)))
+        Console.WriteLine($"session {sessionId}: {sql.ReplaceLineEndings(" ")} -- {String.Join(", ", shown)}")
         Return cmd
     End Function
 
