@@ -1122,7 +1122,7 @@ Partial Class MainMenu
         '
         'NavPRD10
         '
-        Me.NavPRD10.Caption = "[PRD10] SCORE AND LEVEL SETUP"
+        Me.NavPRD10.Caption = "[PRD10] SCORE MASTER DATA"
         Me.NavPRD10.Name = "NavPRD10"
         '
         'NavBarControl14

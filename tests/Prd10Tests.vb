@@ -56,19 +56,30 @@ Public Class Prd10Tests
         Assert.Equal(1, form.DataTable1.Rows.Cast(Of DataRow).Count(Function(r) r("LEVEL").ToString = "T_OLD"))
     End Sub
 
+    ''' <summary>Clicks the control as the mouse does, through its button down and up messages.</summary>
+    Private Shared Sub MouseClick(ByVal target As Control)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each msg As Integer In {&H201, &H202}
+            wndProc.Invoke(target, {Message.Create(target.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr(5 << 16 Or 5))})
+        Next
+    End Sub
+
     <Fact>
     Public Sub RowWithEmptyFieldIsRefusedOnEachGrid()
-        For Each c In {(form.GridControl1, "LEVEL", "[MIN SCORE] ห้ามเป็นค่าว่าง ", form.XtraTabPage1),
-                       (form.GridControl2, "ED_CODE", "[Education Name] ห้ามเป็นค่าว่าง ", form.XtraTabPage2),
-                       (form.GridControl3, "GRADE", "[SCORE UP] ห้ามเป็นค่าว่าง ", form.XtraTabPage3)}
+        For Each c In {(form.GridControl1, "LEVEL", "[MIN SCORE] ห้ามเป็นค่าว่าง ", form.XtraTabPage1, form.BtnSaveLEVEL),
+                       (form.GridControl2, "ED_CODE", "[Education Name] ห้ามเป็นค่าว่าง ", form.XtraTabPage2, form.BtnSaveStartScore),
+                       (form.GridControl3, "GRADE", "[SCORE UP] ห้ามเป็นค่าว่าง ", form.XtraTabPage3, form.BtnSavePoint)}
             form.XtraTabControl1.SelectedTabPage = c.Item4
             Dim grid = c.Item1.Grid
+            grid.Focus()
             c.Item1.AddRow()
             Dim added = grid.CurrentCell.RowIndex
             grid.Rows(added).Cells(c.Item2).Value = "T_X"
-            grid.CurrentCell = grid.Rows(0).Cells(c.Item2)
+            Assert.Equal({c.Item3}, RunAnswering(Sub() grid.CurrentCell = grid.Rows(0).Cells(c.Item2)))
+            ' SAVE shows the same message and saves nothing, which would show a message of its own.
+            Assert.Equal({c.Item3}, RunAnswering(Sub() MouseClick(c.Item5)))
             Assert.Equal(added, grid.CurrentCell.RowIndex)
-            Assert.Equal(c.Item3, grid.Rows(added).ErrorText)
+            c.Item1.DeleteRow()
         Next
     End Sub
 

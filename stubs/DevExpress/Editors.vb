@@ -169,6 +169,17 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As AppearanceObject
         Public Property ButtonStyle As BorderStyles = BorderStyles.Default
+
+        ''' <summary>
+        ''' Mono draws a button's caption only inside the face less 4 pixels on each side; a caption
+        ''' taller than that is drawn here, centred on the whole face.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If TextRenderer.MeasureText(Text, Font).Height > ClientSize.Height - 8 Then
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
+            End If
+        End Sub
     End Class
 
 End Namespace

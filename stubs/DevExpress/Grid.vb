@@ -35,6 +35,13 @@ Namespace DevExpress.XtraGrid
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 
+        ''' <summary>A click on another row is refused before it selects anything while the current row is invalid.</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Dim hit = HitTest(e.X, e.Y)
+            If hit.RowIndex >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex <> hit.RowIndex AndAlso Not Owner.CheckRow(CurrentCell.RowIndex) Then Return
+            MyBase.OnMouseDown(e)
+        End Sub
+
         Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
             If Not [ReadOnly] AndAlso e.KeyData = Keys.Delete AndAlso CurrentRow IsNot Nothing Then
                 Owner.DeleteRow()
@@ -50,7 +57,7 @@ Namespace DevExpress.XtraGrid
     Public Class GridControl
         Inherits Panel
         Implements ISupportInitialize
-        Private initializing As Boolean, busy As Boolean
+        Private initializing As Boolean, busy As Boolean, refused As Boolean
         Private dataSrc As Object, member As String = "", view As BaseView
         Friend ReadOnly Grid As New RowCheckingGrid With {.Owner = Me, .Dock = DockStyle.Fill, .AutoGenerateColumns = False,
             .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False}
@@ -67,7 +74,7 @@ Namespace DevExpress.XtraGrid
                                                   If Not Grid.ReadOnly AndAlso Grid.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.None Then AddRow()
                                               End Sub
             ViewCollection.Added = Sub(v) v.GridControl = Me
-            AllowClosing(Grid, Function() Grid.CurrentRow IsNot Nothing AndAlso Grid.CurrentRow.ErrorText <> "")
+            AllowClosing(Grid, Function() refused)
         End Sub
 
         Public ReadOnly Property ViewCollection As New OwnedCollection(Of BaseView)
@@ -134,9 +141,9 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         ''' <summary>
-        ''' Raises the view's ValidateRow for a row that was edited or added; an invalid row gets
-        ''' e.ErrorText as its ErrorText and False is returned, which keeps the user on it. A new
-        ''' row left untouched is dropped.
+        ''' Raises the view's ValidateRow for a row that was edited or added; for an invalid row
+        ''' e.ErrorText is shown in a message box and False is returned, which keeps the user on it.
+        ''' A new row left untouched is dropped.
         ''' </summary>
         Friend Function CheckRow(index As Integer) As Boolean
             Dim v = TryCast(view, GridView)
@@ -152,7 +159,8 @@ Namespace DevExpress.XtraGrid
             If Not (drv.IsEdit OrElse drv.Row.RowState = DataRowState.Added OrElse drv.Row.RowState = DataRowState.Modified) Then Return True
             Dim e As New ValidateRowEventArgs(index, drv)
             v.RaiseValidateRow(e)
-            r.ErrorText = If(e.Valid, "", e.ErrorText)
+            refused = Not e.Valid
+            If refused Then MessageBox.Show(e.ErrorText)
             Return e.Valid
         End Function
 
