@@ -1,7 +1,3 @@
-''' <summary>
-''' PER15 window, opened from the main menu. Its content is not part of this program; it holds only
-''' its title and gives its menu link back when it closes.
-''' </summary>
 Public Class PER15
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,3 @@
-''' <summary>
-''' PRP07 window, opened from the main menu. Its content is not part of this program; it holds only
-''' its title and gives its menu link back when it closes.
-''' </summary>
 Public Class PRP07
     Inherits System.Windows.Forms.Form
 

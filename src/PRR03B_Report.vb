@@ -14,25 +14,4 @@ Public Class PRR03B_Report
         End Set
     End Property
 
-    Public Overrides Property NewGenerator() As Boolean
-        Get
-            Return True
-        End Get
-        Set(ByVal value As Boolean)
-            ' Do nothing
-        End Set
-    End Property
-
-    ''' <summary>
-    ''' Must equal the embedded resource name, namespace included, or the layout cannot be loaded.
-    ''' </summary>
-    Public Overrides Property FullResourceName() As String
-        Get
-            Return "NorriFen.PRR03B_Report.rpt"
-        End Get
-        Set(ByVal value As String)
-            ' Do nothing
-        End Set
-    End Property
-
 End Class
