@@ -8,18 +8,15 @@ Public Class ReportViewerForm
     Private ReadOnly _parameters As Hashtable
 
     ''' <summary>
-    ''' code names the report (its class name without "_Report"); parameters holds values keyed by
-    ''' parameter name, and the viewer asks for any parameter they leave out.
+    ''' code names the report (its class name without "_Report") and is not kept; parameters holds
+    ''' values keyed by parameter name, and the viewer asks for any parameter they leave out.
     ''' </summary>
     Public Sub New(ByVal code As String, ByVal report As CrystalDecisions.CrystalReports.Engine.ReportDocument, ByVal parameters As Hashtable, ByVal caption As String)
         InitializeComponent()
-        Me.ReportCode = code
         Me.Text = caption
         _report = report
         _parameters = parameters
     End Sub
-
-    Public ReadOnly Property ReportCode() As String
 
     ''' <summary>
     ''' Sets the given parameter values and the logon from Configuration, then hands the report to

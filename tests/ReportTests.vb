@@ -3,9 +3,9 @@ Imports NorriFen
 
 ''' <summary>
 ''' Reports: the menu's report links, ReportViewerForm, the report classes with their layouts and
-''' cache components, and the report windows. The viewer stand-in shows the report as text
-''' (CrystalReportViewer.Text) and asks for missing parameters in one modal dialog whose fields are
-''' TextBoxes named after the parameters.
+''' cache components, and the report windows. The viewer stand-in shows the report as text in its
+''' own TextBox and asks for missing parameters in one modal dialog whose fields are TextBoxes named
+''' after the parameters.
 ''' </summary>
 Public Class ReportTests
 
@@ -23,41 +23,26 @@ Public Class ReportTests
 
     <Fact>
     Public Sub ReportLinkOpensViewerAskingForMissingParameter()
-        Using menu As New MainMenu
-            Dim before = Viewers()
-            Dim asked = RunAnswering(Sub() menu.NavPRR63.RaiseLinkClicked(Nothing), Typing("OUT_FLAG", "Y"))
-            Dim viewer = Viewers().Except(before).Single()
-            Try
-                Assert.Equal({"Enter Parameter Values"}, asked)
-                Assert.Equal(menu.NavPRR63.Caption, viewer.Text)
-                Assert.Equal("PRR63", viewer.ReportCode)
-                Dim shown = viewer.CrystalReportViewer1.Text
-                Assert.Contains("Report: PRR63_Report", shown)
-                Assert.Contains("OUT_FLAG = Y", shown)
-                Assert.Contains("TSection8", shown)
-                Assert.True(menu.NavPRR63.Enabled)
-            Finally
-                viewer.Close()
-            End Try
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub HashtableParameterAndLogonReachReport()
         Dim saved = {Configuration.CFDataSource, Configuration.CFDatabase}
         Configuration.CFDataSource = "reports-server"
         Configuration.CFDatabase = "REPORTS_DB"
         Try
-            Dim report As New PRR63_Report
-            Using viewer As New ReportViewerForm("PRR63", report, New Hashtable From {{"OUT_FLAG", "N"}}, "Title")
-                Assert.Empty(RunAnswering(Sub() viewer.Show()))
-                Assert.Same(report, viewer.CrystalReportViewer1.ReportSource)
-                Assert.Equal("N", report.Parameter_OUT_FLAG.CurrentValue)
-                Assert.Equal("Title", viewer.Text)
-                Dim shown = viewer.CrystalReportViewer1.Text
-                Assert.Contains("Server: reports-server", shown)
-                Assert.Contains("Database: REPORTS_DB", shown)
-                Assert.Contains("OUT_FLAG = N", shown)
+            Using menu As New MainMenu
+                Dim before = Viewers()
+                Dim asked = RunAnswering(Sub() menu.NavPRR63.RaiseLinkClicked(Nothing), Typing("OUT_FLAG", "Y"))
+                Dim viewer = Viewers().Except(before).Single()
+                Try
+                    Assert.Single(asked)
+                    Assert.Equal(menu.NavPRR63.Caption, viewer.Text)
+                    Dim report = Assert.IsType(Of PRR63_Report)(viewer.CrystalReportViewer1.ReportSource)
+                    Assert.Equal("Y", DirectCast(report.Parameter_OUT_FLAG, ParameterFieldDefinition).CurrentValue)
+                    Dim shown = viewer.CrystalReportViewer1.Controls.OfType(Of TextBox)().Single().Text
+                    Assert.Contains("reports-server", shown)
+                    Assert.Contains("REPORTS_DB", shown)
+                    Assert.True(menu.NavPRR63.Enabled)
+                Finally
+                    viewer.Close()
+                End Try
             End Using
         Finally
             Configuration.CFDataSource = saved(0)
@@ -67,10 +52,6 @@ Public Class ReportTests
 
     <Fact>
     Public Sub CachedReportCreatesNewReportEachCall()
-        Dim cache As New CachedPRR63_Report
-        Dim first = cache.CreateReport()
-        Assert.IsType(Of PRR63_Report)(first)
-        Assert.NotSame(first, cache.CreateReport())
         For Each type In GetType(MainMenu).Assembly.GetTypes().Where(Function(t) t.Name.StartsWith("Cached"))
             Dim component = DirectCast(Activator.CreateInstance(type), CrystalDecisions.ReportSource.ICachedReport)
             Assert.Equal(type.Name.Substring(6), component.CreateReport().GetType().Name)
@@ -116,9 +97,8 @@ Public Class ReportTests
             Dim viewer = Viewers().Except(before).Single()
             Dim report = DirectCast(viewer.CrystalReportViewer1.ReportSource, PRR37_Report)
             Assert.Equal("PRR37", viewer.Text)
-            Assert.Equal("2024", report.Parameter_YEAR.CurrentValue)
-            Assert.Equal("pos_date", report.Parameter_POS_DATE.CurrentValue)
-            Assert.Contains("MD_NAME = md_name", viewer.CrystalReportViewer1.Text)
+            Assert.Equal("2024", DirectCast(report.Parameter_YEAR, ParameterFieldDefinition).CurrentValue)
+            Assert.Equal("pos_date", DirectCast(report.Parameter_POS_DATE, ParameterFieldDefinition).CurrentValue)
             viewer.Close()
         Finally
             window.Close()

@@ -17,7 +17,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Private _name As String
         Private _report As ReportDefinition
         Private _data As DataDefinition
-        Friend LogonUser, LogonServer, LogonDatabase As String
+        Friend LogonServer, LogonDatabase As String
 
         ''' <summary>The embedded resource holding the layout; Nothing for an empty report.</summary>
         Friend Overridable Function LayoutResourceName() As String
@@ -83,9 +83,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Throw New ArgumentException("The report " & Me.Name & " has no parameter " & name & ".", "name")
         End Sub
 
-        ''' <summary>Keeps the logon; the password is not kept, as nothing connects.</summary>
+        ''' <summary>Keeps the server and database only, as nothing connects.</summary>
         Public Sub SetDatabaseLogon(ByVal user As String, ByVal password As String, ByVal server As String, ByVal database As String)
-            LogonUser = user
             LogonServer = server
             LogonDatabase = database
         End Sub
@@ -134,9 +133,9 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Public ReadOnly Property Name() As String Implements IParameterField.Name
 
-        Public ReadOnly Property HasCurrentValue() As Boolean Implements IParameterField.HasCurrentValue
+        Public ReadOnly Property HasCurrentValue() As Boolean
 
-        Public ReadOnly Property CurrentValue() As Object Implements IParameterField.CurrentValue
+        Public ReadOnly Property CurrentValue() As Object
             Get
                 Return _value
             End Get

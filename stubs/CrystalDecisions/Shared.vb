@@ -3,11 +3,9 @@
 
 Namespace CrystalDecisions.[Shared]
 
-    ''' <summary>A report parameter: its name and the value given to it, if any.</summary>
+    ''' <summary>A report parameter, known by its name.</summary>
     Public Interface IParameterField
         ReadOnly Property Name() As String
-        ReadOnly Property HasCurrentValue() As Boolean
-        ReadOnly Property CurrentValue() As Object
     End Interface
 
     ''' <summary>Named by the report cache classes' toolbox attribute only.</summary>

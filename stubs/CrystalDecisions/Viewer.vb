@@ -28,15 +28,6 @@ Namespace CrystalDecisions.Windows.Forms
             End Set
         End Property
 
-        ''' <summary>The report as shown; assignments are ignored.</summary>
-        Public Overrides Property Text() As String
-            Get
-                Return If(box Is Nothing, "", box.Text)
-            End Get
-            Set(ByVal value As String)
-            End Set
-        End Property
-
         Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
             MyBase.OnHandleCreated(e)
             If _pending Then BeginInvoke(New MethodInvoker(AddressOf ShowReport))
