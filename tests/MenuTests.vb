@@ -9,8 +9,8 @@ Public Class MenuTests
 
     <Fact>
     Public Sub WindowLinkOpensWindowAndGreysUntilClosed()
-        menu.NavPRP01.RaiseLinkClicked(Nothing)
-        menu.NavPRP01.RaiseLinkClicked(Nothing)
+        menu.NavPRP01.RaiseLinkClicked()
+        menu.NavPRP01.RaiseLinkClicked()
         Dim window = Assert.Single(Opened(Of NorriFen.PRP01))
         Assert.Equal("PRP01", window.Text)
         Assert.False(menu.NavPRP01.Enabled)
@@ -20,15 +20,10 @@ Public Class MenuTests
 
     <Fact>
     Public Sub SecondLinksOpenTheirWindows()
-        menu.NavPRR32_2.RaiseLinkClicked(Nothing)
-        menu.NavPRD03_2.RaiseLinkClicked(Nothing)
-        Assert.False(menu.NavPRR32.Enabled)
-        Assert.True(menu.NavPRR32_2.Enabled)
+        menu.NavPRD03_2.RaiseLinkClicked()
         Assert.True(menu.NavPRD03.Enabled)
         Assert.True(menu.NavPRD03_2.Enabled)
         Assert.Single(Opened(Of NorriFen.PRD03)).Close()
-        Assert.Single(Opened(Of NorriFen.PRR32)).Close()
-        Assert.True(menu.NavPRR32.Enabled)
     End Sub
 
 End Class

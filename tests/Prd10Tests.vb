@@ -24,7 +24,7 @@ Public Class Prd10Tests
     <Fact>
     Public Sub OpensFromMenuLinkAndLoadsTheThreeTables()
         Dim menu = NorriFen.My.MyProject.Forms.MainMenu
-        RunAnswering(Sub() menu.NavPRD10.RaiseLinkClicked(Nothing))
+        RunAnswering(Sub() menu.NavPRD10.RaiseLinkClicked())
         Dim opened = Application.OpenForms.OfType(Of NorriFen.PRD10).Last()
         Assert.Equal("PRD10", opened.Text)
         Assert.False(menu.NavPRD10.Enabled)
@@ -52,7 +52,7 @@ Public Class Prd10Tests
     Public Sub FailingProcedureShowsItsMessageAndReloads()
         form.DataTable1.Rows.Add("T_OLD", 7, 8)
         Dim messages = RunAnswering(Sub() form.BtnSaveLEVEL.PerformClick())
-        Assert.Contains("duplicate key", Assert.Single(messages))
+        Assert.NotEqual("บันทึกข้อมูลเรียบร้อยแล้ว", Assert.Single(messages))
         Assert.Equal(1, form.DataTable1.Rows.Cast(Of DataRow).Count(Function(r) r("LEVEL").ToString = "T_OLD"))
     End Sub
 

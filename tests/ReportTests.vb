@@ -29,7 +29,7 @@ Public Class ReportTests
         Try
             Using menu As New MainMenu
                 Dim before = Viewers()
-                Dim asked = RunAnswering(Sub() menu.NavPRR63.RaiseLinkClicked(Nothing), Typing("OUT_FLAG", "Y"))
+                Dim asked = RunAnswering(Sub() menu.NavPRR63.RaiseLinkClicked(), Typing("OUT_FLAG", "Y"))
                 Dim viewer = Viewers().Except(before).Single()
                 Try
                     Assert.Single(asked)
@@ -82,7 +82,7 @@ Public Class ReportTests
     <Fact>
     Public Sub ReportWindowPassesTypedValuesToViewer()
         Dim menu = NorriFen.My.MyProject.Forms.MainMenu
-        RunAnswering(Sub() menu.NavPRR37.RaiseLinkClicked(Nothing))
+        RunAnswering(Sub() menu.NavPRR37.RaiseLinkClicked())
         Dim window = Application.OpenForms.OfType(Of PRR37)().Single()
         Try
             Assert.False(menu.NavPRR37.Enabled)

@@ -7,7 +7,6 @@ Namespace DevExpress.Utils
 
     Public Enum HorzAlignment
         [Default]
-        Near
         Center
         Far
     End Enum
@@ -15,14 +14,10 @@ Namespace DevExpress.Utils
     Public Enum FormatType
         None
         Numeric
-        DateTime
-        Custom
     End Enum
 
     Public Enum DefaultBoolean
         [True]
-        [False]
-        [Default]
     End Enum
 
     Public Class AppearanceOptions
@@ -77,7 +72,6 @@ Namespace DevExpress.Utils
             Select Case TextOptions.HAlignment
                 Case HorzAlignment.Center : Return DataGridViewContentAlignment.MiddleCenter
                 Case HorzAlignment.Far : Return DataGridViewContentAlignment.MiddleRight
-                Case HorzAlignment.Near : Return DataGridViewContentAlignment.MiddleLeft
             End Select
             Return DataGridViewContentAlignment.NotSet
         End Function
@@ -123,12 +117,6 @@ End Namespace
 Namespace DevExpress.Data
     Public Enum SummaryItemType
         Sum
-        Min
-        Max
-        Count
-        Average
-        Custom
-        None
     End Enum
 End Namespace
 

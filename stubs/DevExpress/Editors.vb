@@ -10,25 +10,15 @@ Imports DevExpress.XtraEditors.Mask
 
 Namespace DevExpress.XtraEditors.Controls
     Public Enum BorderStyles
-        NoBorder
-        Simple
         Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
-        [Default]
     End Enum
 End Namespace
 
 Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
         None
-        DateTime
         Numeric
         RegEx
-        Regular
-        Simple
     End Enum
 
     Public Class MaskProperties
@@ -42,7 +32,7 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemTextEdit
         Implements ISupportInitialize
         Private ReadOnly owner As TextBox
-        Private border As BorderStyles = BorderStyles.Default
+        Private border As BorderStyles
 
         Public Sub New(owner As TextBox)
             Me.owner = owner
@@ -65,8 +55,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As BorderStyles)
                 border = value
-                owner.BorderStyle = If(value = BorderStyles.NoBorder, System.Windows.Forms.BorderStyle.None,
-                    If(value = BorderStyles.Style3D OrElse value = BorderStyles.Default, System.Windows.Forms.BorderStyle.Fixed3D, System.Windows.Forms.BorderStyle.FixedSingle))
+                owner.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
             End Set
         End Property
 
@@ -168,7 +157,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public ReadOnly Property Appearance As AppearanceObject
-        Public Property ButtonStyle As BorderStyles = BorderStyles.Default
+        Public Property ButtonStyle As BorderStyles
 
         ''' <summary>
         ''' Mono draws a button's caption only inside the face less 4 pixels on each side; a caption
@@ -196,7 +185,7 @@ Namespace DevExpress.XtraTab
 
         ''' <summary>Kept only: a TabControl has no header font apart from its pages' font.</summary>
         Public ReadOnly Property AppearancePage As New PageAppearance
-        Public Property HeaderAutoFill As DefaultBoolean = DefaultBoolean.Default
+        Public Property HeaderAutoFill As DefaultBoolean
 
         Public Property SelectedTabPage As XtraTabPage
             Get

@@ -19,7 +19,7 @@ Namespace DevExpress.XtraGrid
 
     Public Class GridColumnSummaryItem
         Public Property DisplayFormat As String = ""
-        Public Property SummaryType As DevExpress.Data.SummaryItemType = DevExpress.Data.SummaryItemType.None
+        Public Property SummaryType As DevExpress.Data.SummaryItemType
     End Class
 
     ''' <summary>
@@ -129,7 +129,6 @@ Namespace DevExpress.XtraGrid
             For Each c In v.ShownColumns()
                 Dim dc As New DataGridViewTextBoxColumn With {.DataPropertyName = c.FieldName, .Name = c.FieldName,
                     .HeaderText = c.HeaderText()}
-                If c.Width > 0 Then dc.Width = c.Width
                 If c.DisplayFormat.FormatType <> FormatType.None Then dc.DefaultCellStyle.Format = c.DisplayFormat.FormatString
                 dc.DefaultCellStyle.Alignment = c.AppearanceCell.Alignment()
                 dc.HeaderCell.Style.Alignment = c.AppearanceHeader.Alignment()
@@ -157,7 +156,7 @@ Namespace DevExpress.XtraGrid
                 Return True
             End If
             If Not (drv.IsEdit OrElse drv.Row.RowState = DataRowState.Added OrElse drv.Row.RowState = DataRowState.Modified) Then Return True
-            Dim e As New ValidateRowEventArgs(index, drv)
+            Dim e As New ValidateRowEventArgs(drv)
             v.RaiseValidateRow(e)
             refused = Not e.Valid
             If refused Then MessageBox.Show(e.ErrorText)
@@ -214,7 +213,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property Caption As String = ""
         Public Property Visible As Boolean
         Public Property VisibleIndex As Integer = -1
-        Public Property Width As Integer
         Public Property ImageAlignment As StringAlignment
         Public ReadOnly Property DisplayFormat As New FormatInfo
         Public ReadOnly Property AppearanceCell As New AppearanceObject
@@ -232,12 +230,10 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class ValidateRowEventArgs
         Inherits EventArgs
 
-        Public Sub New(rowHandle As Integer, row As Object)
-            Me.RowHandle = rowHandle
+        Public Sub New(row As Object)
             Me.Row = row
         End Sub
 
-        Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Row As Object
         Public Property Valid As Boolean = True
         Public Property ErrorText As String = ""

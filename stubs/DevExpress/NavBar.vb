@@ -7,12 +7,8 @@ Imports DevExpress.Utils
 
 Namespace DevExpress.XtraNavBar
 
-    <Flags>
     Public Enum NavBarDragDrop
-        None = 0
-        [Default] = 1
-        AllowDrag = 2
-        AllowDrop = 4
+        None
     End Enum
 
     Public Class NavBarAppearances
@@ -44,7 +40,7 @@ Namespace DevExpress.XtraNavBar
         Public ReadOnly Property Items As New OwnedCollection(Of NavBarItem)
         Public ReadOnly Property Appearance As New NavBarAppearances
         Public Property ActiveGroup As NavBarGroup
-        Public Property DragDropFlags As NavBarDragDrop = NavBarDragDrop.Default
+        Public Property DragDropFlags As NavBarDragDrop
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             initializing = True
@@ -72,7 +68,7 @@ Namespace DevExpress.XtraNavBar
                     Dim link = l
                     l.Label = New LinkLabel With {.AutoSize = True, .UseMnemonic = False, .Margin = New Padding(12, 2, 3, 2),
                         .Font = l.Item.Appearance.FontOr(Appearance.Item.FontOr(Font))}
-                    AddHandler l.Label.LinkClicked, Sub() link.Item.RaiseLinkClicked(link)
+                    AddHandler l.Label.LinkClicked, Sub() link.Item.RaiseLinkClicked()
                     Controls.Add(l.Label)
                 Next
                 g.Sync()
@@ -161,12 +157,6 @@ Namespace DevExpress.XtraNavBar
 
     Public Class NavBarLinkEventArgs
         Inherits EventArgs
-
-        Public Sub New(link As NavBarItemLink)
-            Me.Link = link
-        End Sub
-
-        Public ReadOnly Property Link As NavBarItemLink
     End Class
 
     Public Delegate Sub NavBarLinkEventHandler(sender As Object, e As NavBarLinkEventArgs)
@@ -218,8 +208,8 @@ Namespace DevExpress.XtraNavBar
         End Sub
 
         ''' <summary>What a click on one of the item's links does: raises LinkClicked if enabled.</summary>
-        Friend Sub RaiseLinkClicked(link As NavBarItemLink)
-            If en Then RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs(link))
+        Friend Sub RaiseLinkClicked()
+            If en Then RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs)
         End Sub
     End Class
 
