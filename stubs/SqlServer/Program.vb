@@ -4,14 +4,13 @@
 ' into PostgreSQL on the way (see TsqlToPostgres.vb).
 '
 ' Settings (command-line arguments, all optional):
-'   --address 127.0.0.1   --port 1433   --user sa   --password ""   --database master
+'   --port 1433   --user sa   --password ""   --database master
 '   --postgres "Host=127.0.0.1;Port=5432;Database=...;Username=..."   (an Npgsql connection string)
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
 
 Public Class Settings
-    Public Address As IPAddress = IPAddress.Loopback
     Public Port As Integer = 1433
     Public User As String = "sa"
     Public Password As String = ""
@@ -27,7 +26,6 @@ Module Program
         For i = 0 To args.Length - 1 Step 2
             Dim value = args(i + 1)
             Select Case args(i).ToLowerInvariant()
-                Case "--address" : settings.Address = IPAddress.Parse(value)
                 Case "--port" : settings.Port = Integer.Parse(value)
                 Case "--user" : settings.User = value
                 Case "--password" : settings.Password = value
@@ -37,11 +35,11 @@ Module Program
             End Select
         Next
 
-        ' Code pages 874 and 1252 for varchar parameters.
+        ' Code page 874 for varchar parameters.
         Text.Encoding.RegisterProvider(Text.CodePagesEncodingProvider.Instance)
-        Dim listener As New TcpListener(settings.Address, settings.Port)
+        Dim listener As New TcpListener(IPAddress.Loopback, settings.Port)
         listener.Start()
-        Console.WriteLine($"SQL Server stand-in on {settings.Address}:{settings.Port}, database {settings.Database}, handing on to PostgreSQL")
+        Console.WriteLine($"SQL Server stand-in on {IPAddress.Loopback}:{settings.Port}, database {settings.Database}, handing on to PostgreSQL")
         Dim sessionId = 50
         Do
             Dim client = listener.AcceptTcpClient()

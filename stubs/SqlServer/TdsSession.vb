@@ -8,7 +8,7 @@ Imports SqlServerStandIn.TokenWriter
 
 Public Class TdsSession
     ' TDS message types.
-    Private Const SqlBatch As Byte = 1, RpcRequest As Byte = 3, Attention As Byte = 6
+    Private Const SqlBatch As Byte = 1, RpcRequest As Byte = 3
     Private Const Login7 As Byte = &H10, PreLogin As Byte = &H12
     ' RPC procedure id of sp_executesql, which SqlClient uses for CommandType.Text with parameters.
     Private Const ProcIdExecuteSql As Integer = 10
@@ -36,10 +36,10 @@ Public Class TdsSession
                     Case Login7 : If Not Login(message) Then Exit Do
                     Case SqlBatch : Send(RunBatch(message))
                     Case RpcRequest : Send(RunRpc(message))
-                    Case Else ' attention (cancel), or a request this stand-in does not take
+                    Case Else ' a request this stand-in does not take
                         Dim w As New TokenWriter
-                        If type <> Attention Then w.ErrorMessage($"The SQL Server stand-in does not take TDS message type {type}.")
-                        w.Done(DoneToken, If(type = Attention, DoneAttention, DoneError), 0, 0)
+                        w.ErrorMessage($"The SQL Server stand-in does not take TDS message type {type}.")
+                        w.Done(DoneToken, DoneError, 0, 0)
                         Send(w)
                 End Select
             Loop
@@ -190,7 +190,7 @@ Public Class TdsSession
               found = look.ExecuteReader()
             If found.Read() Then returnsSet = found.GetBoolean(0) : returnType = found.GetString(1)
         End Using
-        If returnsSet OrElse Not {"void", "integer", "bigint"}.Contains(returnType) Then
+        If returnsSet OrElse Not {"void", "integer"}.Contains(returnType) Then
             RunPostgres(w, $"SELECT * FROM ""{func}""({args})", values, DoneInProcToken)
             Return
         End If

@@ -7,7 +7,7 @@ Imports Npgsql
 
 Public Class TokenWriter
     Public Const DoneToken As Byte = &HFD, DoneProcToken As Byte = &HFE, DoneInProcToken As Byte = &HFF
-    Public Const DoneMore As Integer = 1, DoneError As Integer = 2, DoneCount As Integer = &H10, DoneAttention As Integer = &H20
+    Public Const DoneMore As Integer = 1, DoneError As Integer = 2, DoneCount As Integer = &H10
     ' The done token's "current command": SqlClient counts rows affected only for one that is not SELECT.
     Public Const CommandSelect As Integer = &HC1, CommandOther As Integer = &HE0
     ' Thai_CI_AS, so that varchar parameters arrive in code page 874 and keep Thai text.
@@ -67,13 +67,9 @@ Public Class TokenWriter
 
     ' Column kinds of a result set, each sent as the nullable SQL Server type named.
     Private Enum Kind
-        IntN      ' smallint, int, bigint
+        IntN      ' int
         DecimalN  ' decimal(38, s), s the largest scale among the column's values
-        FloatN    ' real, float
-        BitN      ' bit
-        DateN     ' date
-        DateTime2 ' datetime2(7)
-        Text      ' nvarchar(4000), or nvarchar(max) when a value is longer; every other type as text
+        Text      ' nvarchar(4000); every other type as text
     End Enum
 
     ' Writes COLMETADATA and one ROW per row of the reader's current result; returns the row count.
@@ -93,29 +89,19 @@ Public Class TokenWriter
             Dim values = rows.Select(Function(r) r(column)).Where(Function(v) Not IsDBNull(v))
             Int(0, 4) : Int(1, 2) ' user type; flags: nullable
             Select Case True
-                Case type Is GetType(Short), type Is GetType(Integer), type Is GetType(Long)
+                Case type Is GetType(Integer)
                     kinds(c) = Kind.IntN : sizes(c) = Runtime.InteropServices.Marshal.SizeOf(type)
                     Bytes(&H26, CByte(sizes(c)))
                 Case type Is GetType(Decimal)
                     kinds(c) = Kind.DecimalN : sizes(c) = values.Select(Function(v) CInt(CDec(v).Scale)).DefaultIfEmpty(0).Max()
                     Bytes(&H6A, 17, 38, CByte(sizes(c)))
-                Case type Is GetType(Double), type Is GetType(Single)
-                    kinds(c) = Kind.FloatN : sizes(c) = If(type Is GetType(Double), 8, 4)
-                    Bytes(&H6D, CByte(sizes(c)))
-                Case type Is GetType(Boolean)
-                    kinds(c) = Kind.BitN : Bytes(&H68, 1)
-                Case type Is GetType(DateOnly)
-                    kinds(c) = Kind.DateN : Bytes(&H28)
-                Case type Is GetType(DateTime)
-                    kinds(c) = Kind.DateTime2 : Bytes(&H2A, 7)
                 Case Else
                     kinds(c) = Kind.Text
-                    sizes(c) = If(values.Any(Function(v) Convert.ToString(v, CultureInfo.InvariantCulture).Length > 4000), &HFFFF, 8000)
-                    Bytes(&HE7) : Int(sizes(c), 2) : Bytes(Collation)
+                    Bytes(&HE7) : Int(8000, 2) : Bytes(Collation)
             End Select
             ' PostgreSQL folds unquoted names to lower case; the program names its columns in upper case.
             Dim name = reader.GetName(c)
-            BVarChar(If(name = "?column?", "", name.ToUpperInvariant()))
+            BVarChar(name.ToUpperInvariant())
         Next
 
         For Each values In rows
@@ -123,8 +109,8 @@ Public Class TokenWriter
             For c = 0 To count - 1
                 Dim v = values(c)
                 If IsDBNull(v) Then
-                    ' NULL: length 0, or all ones for nvarchar (8 bytes of them for nvarchar(max)).
-                    If kinds(c) <> Kind.Text Then Bytes(0) Else Int(-1, If(sizes(c) = 8000, 2, 8))
+                    ' NULL: length 0, or all ones for nvarchar.
+                    If kinds(c) <> Kind.Text Then Bytes(0) Else Int(-1, 2)
                     Continue For
                 End If
                 Select Case kinds(c)
@@ -134,23 +120,9 @@ Public Class TokenWriter
                         Dim digits = BigInteger.Parse(Math.Abs(d).ToString("F" & sizes(c), CultureInfo.InvariantCulture).Replace(".", ""))
                         Dim magnitude = digits.ToByteArray(isUnsigned:=True)
                         Bytes(17, CByte(If(d < 0, 0, 1))) : Bytes(magnitude) : Bytes(New Byte(15 - magnitude.Length) {})
-                    Case Kind.FloatN
-                        Bytes(CByte(sizes(c)))
-                        Bytes(If(sizes(c) = 8, BitConverter.GetBytes(Convert.ToDouble(v)), BitConverter.GetBytes(Convert.ToSingle(v))))
-                    Case Kind.BitN : Bytes(1, CByte(If(CBool(v), 1, 0)))
-                    Case Kind.DateN : Bytes(3) : Int(CType(v, DateOnly).DayNumber, 3)
-                    Case Kind.DateTime2
-                        Dim t = CDate(v)
-                        Bytes(8) : Int(t.TimeOfDay.Ticks, 5) : Int(t.Subtract(Date.MinValue).Days, 3)
                     Case Kind.Text
                         Dim data = Encoding.Unicode.GetBytes(Convert.ToString(v, CultureInfo.InvariantCulture))
-                        If sizes(c) = 8000 Then
-                            Int(data.Length, 2) : Bytes(data)
-                        Else ' PLP: total length, the data as one chunk, an empty chunk
-                            Int(data.Length, 8)
-                            If data.Length > 0 Then Int(data.Length, 4) : Bytes(data)
-                            Int(0, 4)
-                        End If
+                        Int(data.Length, 2) : Bytes(data)
                 End Select
             Next
         Next
