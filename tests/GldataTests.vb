@@ -8,7 +8,8 @@ Public Class GldataTests
         TestDb.Exec("DELETE FROM [gl_data] WHERE [branch] = '7'")
         For Each r In {({"SALARY", "1000", 10}), ({"SALARY", "2000", 20}), ({"SALARY", "2000", 30}),
                        ({"SALARY", "2001", 40}), ({"SALARY", "3000", 50}), ({"JAPAN", "2000", 60}), ({"JAPAN", "2001", 70}),
-                       ({"BONUS", "2000", 80}), ({"BONUS", "2001", 90})}
+                       ({"BONUS", "2000", 80}), ({"BONUS", "2001", 90}), ({"RETIREMENT", "2000", 80}), ({"RETIREMENT", "2001", 90}),
+                       ({"RETIREMENT_NEW", "2000", 80}), ({"RETIREMENT_NEW", "2001", 90})}
             TestDb.Exec("INSERT INTO [gl_data] ([kind],[pay_date],[branch],[gcode],[gname],[ot_inc],[ot_plus_inc],[total_inc],[fund],[sso],[covid]) " &
                         "VALUES (@p0, '2024-03-25', '7', @p1, @p2, 1, 2, @p3, 3, 4, 5)", r(0), r(1), "G" & r(1), r(2))
         Next
@@ -34,9 +35,12 @@ Public Class GldataTests
                       "2001:G2001:40", "2001:ฝ่ายธุรกิจ:40", "3000:G3000:50", ":TOTAL:150"}, Rows())
     End Sub
 
-    <Fact>
-    Public Sub BonusFromPayDateGivesTotalAndSubtotals()
-        form.TbxType.Text = "2"
+    <Theory>
+    <InlineData("2")>
+    <InlineData("3")>
+    <InlineData("6")>
+    Public Sub BonusAndRetirementFromPayDateGiveTotalAndSubtotals(ByVal type As String)
+        form.TbxType.Text = type
         Assert.Empty(RunAnswering(Sub() form.BtnViewData.PerformClick()))
         Assert.Equal({"2000:G2000:80", "2000:ฝ่ายธุรกิจ:80", "2001:G2001:90", "2001:ฝ่ายธุรกิจ:90", ":TOTAL:170"}, Rows())
     End Sub
