@@ -30,15 +30,19 @@ Namespace DevExpress.XtraGrid
         Inherits DataGridView
         Friend Owner As GridControl
 
+        ''' <summary>True when going to rowIndex would leave the current row while that row fails its check.</summary>
+        Private Function LeavingRefused(rowIndex As Integer) As Boolean
+            Return rowIndex >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex <> rowIndex AndAlso Not Owner.CheckRow(CurrentCell.RowIndex)
+        End Function
+
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
-            If rowIndex >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex <> rowIndex AndAlso Not Owner.CheckRow(CurrentCell.RowIndex) Then Return False
+            If LeavingRefused(rowIndex) Then Return False
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 
         ''' <summary>A click on another row is refused before it selects anything while the current row is invalid.</summary>
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
-            Dim hit = HitTest(e.X, e.Y)
-            If hit.RowIndex >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex <> hit.RowIndex AndAlso Not Owner.CheckRow(CurrentCell.RowIndex) Then Return
+            If LeavingRefused(HitTest(e.X, e.Y).RowIndex) Then Return
             MyBase.OnMouseDown(e)
         End Sub
 
