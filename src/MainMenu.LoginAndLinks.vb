@@ -163,20 +163,20 @@ Partial Public Class MainMenu
     ''' each click opens one more viewer.
     ''' </summary>
     Private Sub NavPRR03B_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR03B.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR03B_Report
         ' The Hashtable passed here is always empty. No entries are added before the viewer is
         ' created.
-        f = New ReportViewerForm("PRR03B", r, _PIS, NavPRR03B.Caption)
+        f = New ReportViewerForm("PRR03B", r, parameterCollection, NavPRR03B.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR03C_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR03C.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR03C_Report
-        f = New ReportViewerForm("PRR03C", r, _PIS, NavPRR03C.Caption)
+        f = New ReportViewerForm("PRR03C", r, parameterCollection, NavPRR03C.Caption)
         f.Show()
     End Sub
 
@@ -194,10 +194,10 @@ Partial Public Class MainMenu
     End Sub
 
     Private Sub NavPRR46A_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR46A.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR46A_Report
-        f = New ReportViewerForm("PRR46A", r, _PIS, NavPRR46A.Caption)
+        f = New ReportViewerForm("PRR46A", r, parameterCollection, NavPRR46A.Caption)
         f.Show()
     End Sub
 
@@ -248,10 +248,10 @@ Partial Public Class MainMenu
     ''' empty Hashtable and the link caption, and the link is left enabled.
     ''' </summary>
     Private Sub NavGL04SRI_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavGL04SRI.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New GL04SRI_Report
-        f = New ReportViewerForm("GL04SRI", r, _PIS, NavGL04SRI.Caption)
+        f = New ReportViewerForm("GL04SRI", r, parameterCollection, NavGL04SRI.Caption)
         f.Show()
     End Sub
 
@@ -288,57 +288,57 @@ Partial Public Class MainMenu
     ''' earlier keep their own report instances.
     ''' </summary>
     Private Sub NavPRR65_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR65.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR65_Report
-        f = New ReportViewerForm("PRR65", r, _PIS, NavPRR65.Caption)
+        f = New ReportViewerForm("PRR65", r, parameterCollection, NavPRR65.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR71_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR71.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR71_Report
-        f = New ReportViewerForm("PRR71", r, _PIS, NavPRR71.Caption)
+        f = New ReportViewerForm("PRR71", r, parameterCollection, NavPRR71.Caption)
         f.Show()
     End Sub
     Private Sub NavPRR72_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR72.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR72_Report
-        f = New ReportViewerForm("PRR72", r, _PIS, NavPRR72.Caption)
+        f = New ReportViewerForm("PRR72", r, parameterCollection, NavPRR72.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR73_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR73.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR73_Report
-        f = New ReportViewerForm("PRR73", r, _PIS, NavPRR73.Caption)
+        f = New ReportViewerForm("PRR73", r, parameterCollection, NavPRR73.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR74_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR74.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR74_Report
-        f = New ReportViewerForm("PRR74", r, _PIS, NavPRR74.Caption)
+        f = New ReportViewerForm("PRR74", r, parameterCollection, NavPRR74.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR75_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR75.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR75_Report
-        f = New ReportViewerForm("PRR75", r, _PIS, NavPRR75.Caption)
+        f = New ReportViewerForm("PRR75", r, parameterCollection, NavPRR75.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR76_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR76.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR76_Report
-        f = New ReportViewerForm("PRR76", r, _PIS, NavPRR76.Caption)
+        f = New ReportViewerForm("PRR76", r, parameterCollection, NavPRR76.Caption)
         f.Show()
     End Sub
 
@@ -470,10 +470,10 @@ Partial Public Class MainMenu
     ''' Hashtable.
     ''' </summary>
     Private Sub NavPRR61_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR61.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR61_Report
-        f = New ReportViewerForm("PRR61", r, _PIS, NavPRR61.Caption)
+        f = New ReportViewerForm("PRR61", r, parameterCollection, NavPRR61.Caption)
         f.Show()
     End Sub
 
@@ -497,10 +497,10 @@ Partial Public Class MainMenu
     ''' This one opens in the report viewer, so repeated clicks open separate viewers for SWR04.
     ''' </summary>
     Private Sub NavSWR04_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavSWR04.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New SWR04_Report
-        f = New ReportViewerForm("SWR04", r, _PIS, NavSWR04.Caption)
+        f = New ReportViewerForm("SWR04", r, parameterCollection, NavSWR04.Caption)
         f.Show()
     End Sub
 
@@ -705,18 +705,18 @@ Partial Public Class MainMenu
     ''' link can be clicked again depends on which pattern its handler uses.
     ''' </summary>
     Private Sub NavPRR59_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR59.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR59_Report
-        f = New ReportViewerForm("PRR59", r, _PIS, NavPRR59.Caption)
+        f = New ReportViewerForm("PRR59", r, parameterCollection, NavPRR59.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR60_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR60.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR60_Report
-        f = New ReportViewerForm("PRR60", r, _PIS, NavPRR60.Caption)
+        f = New ReportViewerForm("PRR60", r, parameterCollection, NavPRR60.Caption)
         f.Show()
     End Sub
 
@@ -797,58 +797,58 @@ Partial Public Class MainMenu
     ''' two links are independent, so disabling one has no effect on the other.
     ''' </summary>
     Private Sub NavPRR52A_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR52A.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR52A_Report
-        f = New ReportViewerForm("PRR52A", r, _PIS, NavPRR52A.Caption)
+        f = New ReportViewerForm("PRR52A", r, parameterCollection, NavPRR52A.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR53_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR53.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR53_Report
-        f = New ReportViewerForm("PRR53", r, _PIS, NavPRR53.Caption)
+        f = New ReportViewerForm("PRR53", r, parameterCollection, NavPRR53.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR54_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR54.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR54_Report
-        f = New ReportViewerForm("PRR54", r, _PIS, NavPRR54.Caption)
+        f = New ReportViewerForm("PRR54", r, parameterCollection, NavPRR54.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR55_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR55.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR55_Report
-        f = New ReportViewerForm("PRR55", r, _PIS, NavPRR55.Caption)
+        f = New ReportViewerForm("PRR55", r, parameterCollection, NavPRR55.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR56_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR56.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR56_Report
-        f = New ReportViewerForm("PRR56", r, _PIS, NavPRR56.Caption)
+        f = New ReportViewerForm("PRR56", r, parameterCollection, NavPRR56.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR57_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR57.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR57_Report
-        f = New ReportViewerForm("PRR57", r, _PIS, NavPRR57.Caption)
+        f = New ReportViewerForm("PRR57", r, parameterCollection, NavPRR57.Caption)
         f.Show()
     End Sub
 
     Private Sub NavPRR58_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR58.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR58_Report
-        f = New ReportViewerForm("PRR58", r, _PIS, NavPRR58.Caption)
+        f = New ReportViewerForm("PRR58", r, parameterCollection, NavPRR58.Caption)
         f.Show()
     End Sub
 
@@ -858,19 +858,19 @@ Partial Public Class MainMenu
     ''' can be open at once.
     ''' </summary>
     Private Sub NavPRR62_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR62.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR62_Report
-        f = New ReportViewerForm("PRR62", r, _PIS, NavPRR62.Caption)
+        f = New ReportViewerForm("PRR62", r, parameterCollection, NavPRR62.Caption)
         f.Show()
     End Sub
 
 
     Private Sub NavPRR63_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavPRR63.LinkClicked
-        Dim _PIS As New Hashtable
+        Dim parameterCollection As New Hashtable
         Dim f As ReportViewerForm
         Dim r As New PRR63_Report
-        f = New ReportViewerForm("PRR63", r, _PIS, NavPRR63.Caption)
+        f = New ReportViewerForm("PRR63", r, parameterCollection, NavPRR63.Caption)
         f.Show()
     End Sub
 
