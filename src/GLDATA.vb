@@ -98,13 +98,13 @@ Public Class GLDATA
 
                 totalRow2000("GCODE") = "2000"
                 totalRow2000("GNAME") = "ฝ่ายธุรกิจ"
-                ' The string "0" is converted to row index 0. When the procedure returns no rows,
+                ' The branch comes from the first row. When the procedure returns no rows,
                 ' row 0 is the TOTAL row itself, and both subtotal rows get an empty branch.
-                totalRow2000("BRANCH") = DataTable1.Rows("0")("BRANCH")
+                totalRow2000("BRANCH") = DataTable1.Rows(0)("BRANCH")
 
                 totalRow2001("GCODE") = "2001"
                 totalRow2001("GNAME") = "ฝ่ายธุรกิจ"
-                totalRow2001("BRANCH") = DataTable1.Rows("0")("BRANCH")
+                totalRow2001("BRANCH") = DataTable1.Rows(0)("BRANCH")
 
                 For Each dr As DataRow In DataTable1.Rows
                     ' This is an exact string match. A GCODE with padding or another format is not
@@ -205,11 +205,11 @@ Public Class GLDATA
 
                 totalRow2000("GCODE") = "2000"
                 totalRow2000("GNAME") = "ฝ่ายธุรกิจ"
-                totalRow2000("BRANCH") = DataTable1.Rows("0")("BRANCH")
+                totalRow2000("BRANCH") = DataTable1.Rows(0)("BRANCH")
 
                 totalRow2001("GCODE") = "2001"
                 totalRow2001("GNAME") = "ฝ่ายธุรกิจ"
-                totalRow2001("BRANCH") = DataTable1.Rows("0")("BRANCH")
+                totalRow2001("BRANCH") = DataTable1.Rows(0)("BRANCH")
 
                 For Each dr As DataRow In DataTable1.Rows
                     If dr("GCODE").ToString = "2000" Then
@@ -303,11 +303,11 @@ Public Class GLDATA
 
                 totalRow2000("GCODE") = "2000"
                 totalRow2000("GNAME") = "ฝ่ายธุรกิจ"
-                totalRow2000("BRANCH") = DataTable1.Rows("0")("BRANCH")
+                totalRow2000("BRANCH") = DataTable1.Rows(0)("BRANCH")
 
                 totalRow2001("GCODE") = "2001"
                 totalRow2001("GNAME") = "ฝ่ายธุรกิจ"
-                totalRow2001("BRANCH") = DataTable1.Rows("0")("BRANCH")
+                totalRow2001("BRANCH") = DataTable1.Rows(0)("BRANCH")
 
                 For Each dr As DataRow In DataTable1.Rows
                     If dr("GCODE").ToString = "2000" Then
@@ -486,11 +486,11 @@ Public Class GLDATA
 
                 totalRow2000("GCODE") = "2000"
                 totalRow2000("GNAME") = "ฝ่ายธุรกิจ"
-                totalRow2000("BRANCH") = DataTable1.Rows("0")("BRANCH")
+                totalRow2000("BRANCH") = DataTable1.Rows(0)("BRANCH")
 
                 totalRow2001("GCODE") = "2001"
                 totalRow2001("GNAME") = "ฝ่ายธุรกิจ"
-                totalRow2001("BRANCH") = DataTable1.Rows("0")("BRANCH")
+                totalRow2001("BRANCH") = DataTable1.Rows(0)("BRANCH")
 
                 For Each dr As DataRow In DataTable1.Rows
                     If dr("GCODE").ToString = "2000" Then
