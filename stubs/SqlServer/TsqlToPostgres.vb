@@ -61,11 +61,8 @@ Public Module TsqlToPostgres
     ' function argument needs ('2025-01-25' to date, '2025' to integer), as SQL Server converts
     ' implicitly; text that does not convert fails with PostgreSQL's error.
     Public Function Parameter(value As Object) As NpgsqlParameter
-        Dim text As Object
-        Select Case True
-            Case value Is Nothing : text = DBNull.Value
-            Case Else : text = Convert.ToString(value, CultureInfo.InvariantCulture)
-        End Select
+        Dim text As Object = DBNull.Value
+        If value IsNot Nothing Then text = Convert.ToString(value, CultureInfo.InvariantCulture)
         Return New NpgsqlParameter With {.NpgsqlDbType = NpgsqlDbType.Unknown, .Value = text}
     End Function
 
